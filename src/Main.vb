@@ -1,7 +1,7 @@
 Module Main
     Public Sub Main()
         Dim oForm As New Form1
-        ' Show returns at once, without waiting for the window to close.
-        oForm.Show()
+        ' Run shows the form and keeps the message loop going until the window closes.
+        Application.Run(oForm)
     End Sub
 End Module

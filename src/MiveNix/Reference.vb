@@ -5,6 +5,90 @@ Imports System.Xml.Serialization
 
 Namespace MiveNix
     
+    ''' <summary>
+    ''' The MiveNix site's SOAP web service. Every call carries the login, and Url must be set to
+    ''' the site's CS_Outlook2019.asmx before the first call.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="CS_Outlook2019Soap", [Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class CS_Outlook2019
+        Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+        
+        '''<remarks/>
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ckUserLogin", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function ckUserLogin(ByVal strUserName As String, ByVal strPassword As String, ByRef rtnstr As String) As Boolean
+            Dim results() As Object = Me.Invoke("ckUserLogin", New Object() {strUserName, strPassword, rtnstr})
+            rtnstr = CType(results(1),String)
+            Return CType(results(0),Boolean)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetFileList", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetFileList(ByVal strUserName As String, ByVal strPassword As String, ByVal strSearch As String, ByVal Inactive As String, ByRef strReturnCode As Integer, ByRef strReturn As String, ByRef dsReturnDataSet As System.Data.DataSet) As Boolean
+            Dim results() As Object = Me.Invoke("GetFileList", New Object() {strUserName, strPassword, strSearch, Inactive, strReturnCode, strReturn, dsReturnDataSet})
+            strReturnCode = CType(results(1),Integer)
+            strReturn = CType(results(2),String)
+            dsReturnDataSet = CType(results(3),System.Data.DataSet)
+            Return CType(results(0),Boolean)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetDocumentTemplates", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetDocumentTemplates(ByVal strUserName As String, ByVal strPassword As String, ByRef strReturnCode As Integer, ByRef strReturn As String, ByRef dsReturnDataSet As System.Data.DataSet) As Boolean
+            Dim results() As Object = Me.Invoke("GetDocumentTemplates", New Object() {strUserName, strPassword, strReturnCode, strReturn, dsReturnDataSet})
+            strReturnCode = CType(results(1),Integer)
+            strReturn = CType(results(2),String)
+            dsReturnDataSet = CType(results(3),System.Data.DataSet)
+            Return CType(results(0),Boolean)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetClosingParties", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetClosingParties(ByVal strUserName As String, ByVal strPassword As String, ByVal Closing_id As String, ByRef strReturnCode As Integer, ByRef strReturn As String, ByRef dsReturnDataSet As System.Data.DataSet) As Boolean
+            Dim results() As Object = Me.Invoke("GetClosingParties", New Object() {strUserName, strPassword, Closing_id, strReturnCode, strReturn, dsReturnDataSet})
+            strReturnCode = CType(results(1),Integer)
+            strReturn = CType(results(2),String)
+            dsReturnDataSet = CType(results(3),System.Data.DataSet)
+            Return CType(results(0),Boolean)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetCompleteTasks", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetCompleteTasks(ByVal strUserName As String, ByVal strPassword As String, ByVal Closing_id As String, ByRef strReturnCode As Integer, ByRef strReturn As String, ByRef dsReturnDataSet As System.Data.DataSet) As Boolean
+            Dim results() As Object = Me.Invoke("GetCompleteTasks", New Object() {strUserName, strPassword, Closing_id, strReturnCode, strReturn, dsReturnDataSet})
+            strReturnCode = CType(results(1),Integer)
+            strReturn = CType(results(2),String)
+            dsReturnDataSet = CType(results(3),System.Data.DataSet)
+            Return CType(results(0),Boolean)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetTemplateAccess", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetTemplateAccess(ByVal strUserName As String, ByVal strPassword As String, ByVal Closing_id As Integer, ByVal Template_id As Integer, ByRef strReturnCode As Integer, ByRef strReturn As String, ByRef dsReturnDataSet As System.Data.DataSet) As Boolean
+            Dim results() As Object = Me.Invoke("GetTemplateAccess", New Object() {strUserName, strPassword, Closing_id, Template_id, strReturnCode, strReturn, dsReturnDataSet})
+            strReturnCode = CType(results(1),Integer)
+            strReturn = CType(results(2),String)
+            dsReturnDataSet = CType(results(3),System.Data.DataSet)
+            Return CType(results(0),Boolean)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/AddDocument", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function AddDocument(ByVal strUserName As String, ByVal strPassword As String, ByVal Closing_id As Integer, ByVal DocName As String, <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")> ByVal Contents() As Byte, ByVal Extension As String, ByVal DocTemplate As Integer, ByVal IsSecure As String, ByVal CompleteTask As String, ByVal Notes As String, ByVal UserAcess As String, ByVal DocNotify As String, ByVal ConvertPDF As String, ByRef strReturnCode As Integer, ByRef strReturn As String) As Boolean
+            Dim results() As Object = Me.Invoke("AddDocument", New Object() {strUserName, strPassword, Closing_id, DocName, Contents, Extension, DocTemplate, IsSecure, CompleteTask, Notes, UserAcess, DocNotify, ConvertPDF, strReturnCode, strReturn})
+            strReturnCode = CType(results(1),Integer)
+            strReturn = CType(results(2),String)
+            Return CType(results(0),Boolean)
+        End Function
+    End Class
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
