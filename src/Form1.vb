@@ -457,10 +457,6 @@ Public Class Form1
                 txtUsername.Text = My.Settings.UserName
                 txtPassword.Text = My.Settings.Password
                 txtWebsiteURL.Text = My.Settings.WebsiteURL
-                If My.Settings.UserName.ToString.ToLower = "sysadmin" Then
-
-                    btnEraseSettings.Visible = True
-                End If
             End If
             Try
                 If txtUsername.Text = "USERNAME" And txtPassword.Text = "PASSWORD" Then
@@ -469,6 +465,10 @@ Public Class Form1
             Catch ex As Exception
 
             End Try
+        End If
+        If My.Settings.UserName.ToString.ToLower = "sysadmin" Then
+
+            btnEraseSettings.Visible = True
         End If
 
         txtTempDir.Text = My.Settings.TempDir
@@ -1267,6 +1267,9 @@ Public Class Form1
     End Sub
 
     Private Sub cbShowClosed_CheckedChanged(sender As Object, e As EventArgs) Handles cbShowClosed.CheckedChanged
+        ' Dropping the loaded list makes GetClosings ask the service again, with or without
+        ' closed files.
+        MyFiles = Nothing
         btnSearch.Enabled = False
         txtSearch.Enabled = False
         GetClosings()

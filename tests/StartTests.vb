@@ -3,10 +3,11 @@
 Public Class StartTests
     <Fact>
     Public Sub NoSavedSiteOpensTheSettingsPanel()
-        Dim f = TestSupport.OpenForm()
+        ResetSettings()
+        Dim f = OpenForm()
         Assert.True(f.PanelSettings.Visible)
         Assert.Equal("Enter Account Settings", f.Text)
         Assert.Equal("Enter Account Settings", f.ToolStripStatusLabel1.Text)
-        f.Dispose()
+        CloseForms()
     End Sub
 End Class
