@@ -122,10 +122,10 @@ Public Module TestSupport
     End Sub
 
     ''' <summary>
-    ''' A click on a control that is not a button, such as a row of a grid.
+    ''' A click on a control that is not a button, such as a row of a grid, or another of its events.
     ''' </summary>
-    Public Sub RaiseClick(control As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    Public Sub RaiseClick(control As Control, Optional handler As String = "OnClick")
+        GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
         Application.DoEvents()
     End Sub
 
