@@ -12,16 +12,19 @@ Public Module TestSupport
     Public Const Pass As String = "demo123"
 
     ''' <summary>
-    ''' My.Settings is stored under XDG_CONFIG_HOME, so the tests keep their own. Every form starts
+    ''' Mono keeps My.Settings under XDG_DATA_HOME, so the tests keep their own. Every form starts
     ''' from the defaults.
     ''' </summary>
     Public Sub ResetSettings()
         Static folder As String
         If folder Is Nothing Then
             folder = NewFolder()
-            Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", folder)
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", folder)
         End If
-        CS_Document.My.Settings.Reset()
+        Dim saved = CS_Document.My.Settings
+        For Each setting As System.Configuration.SettingsProperty In saved.Properties
+            saved(setting.Name) = Convert.ChangeType(setting.DefaultValue, setting.PropertyType)
+        Next
     End Sub
 
     Public Function NewFolder() As String
