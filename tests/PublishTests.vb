@@ -155,6 +155,7 @@ Public Class PublishTests
         PickClosing(f, "2026-0101 Smith Purchase - 12 Oak Lane")
         Click(f.btnPubAttachement)
         File.Delete(document)
+        Assert.Equal({"Unable To Open document."}, Messages(Sub() Click(f.btnViewFile)))
         Click(f.btnAttachContinue)
         Assert.False(f.btnConfirmPublish.Enabled)
         Assert.False(f.btnPublishBack.Enabled)
