@@ -5,12 +5,6 @@
 Public Class PublishTests
     Inherits ServiceTest
 
-    Private Function OpenWithSite(ParamArray files As String()) As Form1
-        ResetSettings()
-        SaveSite(Site)
-        Return OpenForm(files)
-    End Function
-
     Private Sub PickClosing(f As Form1, display As String)
         For Each row As DataGridViewRow In f.DG_FileList.Rows
             row.Selected = row.Cells(1).Value = display
@@ -74,7 +68,6 @@ Public Class PublishTests
 
     <Fact>
     Public Sub UseFileNameKeepsTheTitleAndACheckedPartyForcesSecured()
-        ResetSettings()
         SaveSite(Site)
         CS_Document.My.Settings.UseFileName = True
         Dim f = OpenForm({NewDocument("closing letter.txt")})

@@ -62,9 +62,7 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub OnlySysadminMayDeleteTheSettings()
-        ResetSettings()
-        SaveSite(Site)
-        Dim f = OpenForm({NewDocument("deed.txt")})
+        Dim f = OpenWithSite(NewDocument("deed.txt"))
         Click(f.btnSettings)
         Assert.False(f.btnEraseSettings.Visible)
 

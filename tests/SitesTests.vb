@@ -19,9 +19,7 @@ Public Class SitesTests
     End Sub
 
     Private Function OpenSites() As CS_Settings
-        ResetSettings()
-        SaveSite(Site)
-        Dim f = OpenForm({NewDocument("deed.txt")})
+        Dim f = OpenWithSite(NewDocument("deed.txt"))
         SaveSecondSite()
         Click(f.btnSettings)
         Click(f.btnAdditionalSites)
@@ -70,7 +68,6 @@ Public Class SitesTests
 
     <Fact>
     Public Sub ThePickedSiteFillsTheSettings()
-        ResetSettings()
         SaveSite(Site)
         SaveSecondSite()
         CS_Document.My.Settings.WebsiteURL4 = "http://localhost:2"

@@ -18,10 +18,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub TheChosenFileBecomesTheDocument()
-        ResetSettings()
-        SaveSite(Site)
-        Dim document = NewDocument("purchase agreement.txt")
-        Dim f = OpenForm({document})
+        Dim f = OpenWithSite(NewDocument("purchase agreement.txt"))
         Assert.Equal("Publishing: purchase agreement.txt", f.ToolStripStatusLabel1.Text)
         Assert.Equal("purchase agreement", f.txtAttachTitle1.Text)
         Assert.False(f.cbConvertPDF.Enabled)
@@ -29,7 +26,6 @@ Public Class StartTests
 
     <Fact>
     Public Sub FilesOnTheCommandLineAreQueued()
-        ResetSettings()
         SaveSite(Site)
         Dim first = NewDocument("first.txt")
         Dim second = NewDocument("second.txt")

@@ -34,9 +34,10 @@ Public Module TestSupport
     End Function
 
     ''' <summary>
-    ''' Saves site as the primary site with the demo login.
+    ''' Starts from the default settings and saves site as the primary site with the demo login.
     ''' </summary>
     Public Sub SaveSite(site As Service)
+        ResetSettings()
         CS_Document.My.Settings.WebsiteURL = site.Url
         CS_Document.My.Settings.UserName = User
         CS_Document.My.Settings.Password = Pass
@@ -187,6 +188,14 @@ Public MustInherit Class ServiceTest
     Implements IDisposable
 
     Protected ReadOnly Site As New Service
+
+    ''' <summary>
+    ''' Opens Form1 with the stand-in saved as the site, choosing files in the Open dialog.
+    ''' </summary>
+    Protected Function OpenWithSite(ParamArray files As String()) As Form1
+        SaveSite(Site)
+        Return OpenForm(files)
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseForms()
