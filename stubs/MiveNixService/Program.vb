@@ -121,6 +121,7 @@ Module Program
             reply(-1, "Invalid username or password", Nothing)
             Return False
         End If
+        Dim closing = Val(arg("Closing_id"))
         Select Case call_.LocalName
             Case "GetFileList"
                 Dim search = arg("strSearch")
@@ -130,18 +131,14 @@ Module Program
             Case "GetDocumentTemplates"
                 reply(0, "", Pick("Template", Function(r) True))
             Case "GetClosingParties"
-                Dim closing = Val(arg("Closing_id"))
                 reply(0, "", Pick("Party", Function(r) r("Closing_id") = closing))
             Case "GetCompleteTasks"
-                Dim closing = Val(arg("Closing_id"))
                 reply(0, "", Pick("Task", Function(r) r("Closing_id") = closing AndAlso r("Done") <> "Y"))
             Case "GetTemplateAccess"
-                Dim closing = Val(arg("Closing_id"))
                 Dim template = Val(arg("Template_id"))
                 Dim granted = Data.Tables("TemplateAccess").Rows.Cast(Of DataRow).Where(Function(g) g("Document_Template_Id") = template).Select(Function(g) CInt(g("UserId"))).ToList()
                 reply(0, "", Pick("Party", Function(r) r("Closing_id") = closing AndAlso granted.Contains(r("UserId"))))
             Case "AddDocument"
-                Dim closing = Val(arg("Closing_id"))
                 If Not Data.Tables("File").Rows.Cast(Of DataRow).Any(Function(r) r("Closing_id") = closing) Then
                     reply(-2, "No such file", Nothing)
                     Return False
