@@ -50,6 +50,7 @@ Public Class SettingsTests
         Dim saved = CS_Document.My.Settings
         Assert.Equal({Site.Url, User, Pass, f.txtTempDir.Text, "True"}, {saved.WebsiteURL, saved.UserName, saved.Password, saved.TempDir, saved.DefaultShowClosed})
         Assert.True(saved.UseFileName)
+        Assert.NotEqual(Pass, CStr(saved("Password")))
         Assert.Equal(3, f.dd_DocTemplate.Items.Count)
         Assert.Equal(3, f.DG_FileList.Rows.Count)
 

@@ -64,6 +64,7 @@ Public Class SitesTests
         Dim saved = CS_Document.My.Settings
         Assert.Equal({Site.Url, "Main", "WEBSITE URL", Site.Url & "/", "sysadmin", "admin123", "Third"},
                      {saved.WebsiteURL, saved.WebsiteName, saved.WebsiteURL2, saved.WebsiteURL3, saved.UserName3, saved.Password3, saved.WebsiteName3})
+        Assert.NotEqual("admin123", CStr(saved("Password3")))
     End Sub
 
     <Fact>

@@ -16,6 +16,22 @@ Namespace My
             End Get
         End Property
 
+        ''' <summary>
+        ''' The passwords are stored encrypted for the current user (DPAPI), as Base64. A stored
+        ''' value that does not decrypt, such as a password saved before in plain text, reads as it is.
+        ''' </summary>
+        Private Shared Function Protect(value As String) As String
+            Return Convert.ToBase64String(Global.System.Security.Cryptography.ProtectedData.Protect(Text.Encoding.UTF8.GetBytes(value), Nothing, Global.System.Security.Cryptography.DataProtectionScope.CurrentUser))
+        End Function
+
+        Private Shared Function Unprotect(value As String) As String
+            Try
+                Return Text.Encoding.UTF8.GetString(Global.System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(value), Nothing, Global.System.Security.Cryptography.DataProtectionScope.CurrentUser))
+            Catch ex As Exception
+                Return value
+            End Try
+        End Function
+
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property UserName() As String
             Get
@@ -29,10 +45,10 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property Password() As String
             Get
-                Return CType(Me("Password"), String)
+                Return Unprotect(CType(Me("Password"), String))
             End Get
             Set
-                Me("Password") = Value
+                Me("Password") = Protect(Value)
             End Set
         End Property
 
@@ -69,10 +85,10 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property Password2() As String
             Get
-                Return CType(Me("Password2"), String)
+                Return Unprotect(CType(Me("Password2"), String))
             End Get
             Set
-                Me("Password2") = Value
+                Me("Password2") = Protect(Value)
             End Set
         End Property
 
@@ -109,10 +125,10 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property Password3() As String
             Get
-                Return CType(Me("Password3"), String)
+                Return Unprotect(CType(Me("Password3"), String))
             End Get
             Set
-                Me("Password3") = Value
+                Me("Password3") = Protect(Value)
             End Set
         End Property
 
@@ -149,10 +165,10 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property Password4() As String
             Get
-                Return CType(Me("Password4"), String)
+                Return Unprotect(CType(Me("Password4"), String))
             End Get
             Set
-                Me("Password4") = Value
+                Me("Password4") = Protect(Value)
             End Set
         End Property
 
@@ -189,10 +205,10 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property Password5() As String
             Get
-                Return CType(Me("Password5"), String)
+                Return Unprotect(CType(Me("Password5"), String))
             End Get
             Set
-                Me("Password5") = Value
+                Me("Password5") = Protect(Value)
             End Set
         End Property
 
@@ -229,10 +245,10 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property Password6() As String
             Get
-                Return CType(Me("Password6"), String)
+                Return Unprotect(CType(Me("Password6"), String))
             End Get
             Set
-                Me("Password6") = Value
+                Me("Password6") = Protect(Value)
             End Set
         End Property
 
@@ -269,10 +285,10 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property Password7() As String
             Get
-                Return CType(Me("Password7"), String)
+                Return Unprotect(CType(Me("Password7"), String))
             End Get
             Set
-                Me("Password7") = Value
+                Me("Password7") = Protect(Value)
             End Set
         End Property
 
@@ -309,10 +325,10 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property Password8() As String
             Get
-                Return CType(Me("Password8"), String)
+                Return Unprotect(CType(Me("Password8"), String))
             End Get
             Set
-                Me("Password8") = Value
+                Me("Password8") = Protect(Value)
             End Set
         End Property
 
@@ -349,10 +365,10 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property Password9() As String
             Get
-                Return CType(Me("Password9"), String)
+                Return Unprotect(CType(Me("Password9"), String))
             End Get
             Set
-                Me("Password9") = Value
+                Me("Password9") = Protect(Value)
             End Set
         End Property
 
@@ -389,10 +405,10 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property Password10() As String
             Get
-                Return CType(Me("Password10"), String)
+                Return Unprotect(CType(Me("Password10"), String))
             End Get
             Set
-                Me("Password10") = Value
+                Me("Password10") = Protect(Value)
             End Set
         End Property
 
