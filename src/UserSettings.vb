@@ -151,6 +151,8 @@ Public Class UserSettings
     End Sub
 
     Private Sub cbx_website_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbx_website.SelectedIndexChanged
+        ' Clearing the items raises this with no selection; the reselect that follows fills the boxes.
+        If cbx_website.SelectedIndex < 0 Then Exit Sub
         Dim S As SiteSetting = Sites(cbx_website.SelectedIndex)
         txtSiteURL.Text = S.SiteURL
         txtUsername.Text = S.SiteUsername
