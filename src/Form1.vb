@@ -833,9 +833,12 @@ Public Class Form1
     End Sub
 
     Private Sub txtSearch_TextChanged(sender As Object, e As EventArgs) Handles txtSearch.TextChanged
-        ' The filter runs on the rows already loaded. Single quotes are doubled so they stay
-        ' inside the RowFilter literal, for example O'Neil becomes 'O''Neil'.
-        MyFiles.Tables(0).DefaultView.RowFilter = "PrimaryDisplay like '%" & Trim(txtSearch.Text).Replace("'", "''") & "%'"
+        ' The filter runs on the rows already loaded. Brackets, * and % are put in brackets so they
+        ' match as plain text, and single quotes are doubled so they stay inside the RowFilter
+        ' literal, for example O'Neil becomes 'O''Neil'. There is nothing to filter while no list
+        ' has come back.
+        If MyFiles Is Nothing Then Exit Sub
+        MyFiles.Tables(0).DefaultView.RowFilter = "PrimaryDisplay like '%" & System.Text.RegularExpressions.Regex.Replace(Trim(txtSearch.Text), "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
 
         DG_FileList.ClearSelection()
         DG_FileList.DataSource = MyFiles.Tables(0).DefaultView
@@ -1256,8 +1259,9 @@ Public Class Form1
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
         ' Clearing the tables makes the early-exit check in GetClosings throw, and its empty catch
-        ' lets the code go on, so Search always fetches a fresh list from the service.
-        MyFiles.Tables.Clear()
+        ' lets the code go on, so Search always fetches a fresh list from the service. MyFiles is
+        ' Nothing when no list has come back yet.
+        If MyFiles IsNot Nothing Then MyFiles.Tables.Clear()
 
         btnSearch.Enabled = False
         txtSearch.Enabled = False

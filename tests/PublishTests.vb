@@ -24,6 +24,8 @@ Public Class PublishTests
 
         f.txtSearch.Text = "O'Neil"
         Assert.Equal({"2026-0102 O'Neil Refinance - 4 Elm Court"}, Displays(f))
+        f.txtSearch.Text = "Smith*Purchase [1"
+        Assert.Empty(Displays(f))
 
         f.txtSearch.Text = "2025"
         f.cbShowClosed.Checked = True
