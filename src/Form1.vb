@@ -1206,9 +1206,9 @@ Public Class Form1
             If cbConvertPDF.Checked = True Then ConvToPDF = "True"
             Dim notes As String = txtNotes1.Text
             Dim SBC As Boolean = SvcMiveNix.AddDocument(Username, Password, ClosId, AttTitle, AttContent, extension, DocTemplateID, InternalOnly, TaskLinkId, notes, TmpLockedUsers, Notify, ConvToPDF, ErrNbr, ErrDsc)
-            ' A positive ErrNbr is treated as success. It is recorded in TmpSaveId and the summary
-            ' turns green.
-            If ErrNbr > 0 Then
+            ' A True result with a positive ErrNbr is success. It is recorded in TmpSaveId and the
+            ' summary turns green. Anything else is shown as a publish error and the file stays queued.
+            If SBC = True And ErrNbr > 0 Then
                 If TmpSaveId.Length > 0 Then
                     TmpSaveId += ","
                     ccvName += ", "
@@ -1220,7 +1220,11 @@ Public Class Form1
                 lbDP.ForeColor = Color.Green
                 lblPublishInfo.ForeColor = Color.Green
                 lblPublishDocs.ForeColor = Color.Green
-
+            Else
+                lblPublishResults.Text = "Publish Error"
+                lblPublishResults.ForeColor = Color.Red
+                ToolStripStatusLabel1.Text = "Publish Error"
+                Exit Sub
             End If
             lblPublishResults.Text = ccvName
             ToolStripStatusLabel1.Text = "Publish Complete: " + ccvName
@@ -1545,8 +1549,10 @@ Public Class Form1
         lbDP.ForeColor = Color.Black
         lblPublishResults.ForeColor = Color.Black
         ' Resetting to the placeholder values 0 clears the template and task carried over from the
-        ' previous document.
+        ' previous document. The last applied template is forgotten too, so picking it again
+        ' applies its defaults.
         dd_DocTemplate.SelectedValue = 0
+        txtDocTemplate.Text = ""
         txtAttachTitle1.Text = ""
         cbCompleteTask1.SelectedValue = 0
 
@@ -1554,6 +1560,11 @@ Public Class Form1
         cbConvertPDF.Checked = False
         txtNotes1.Text = ""
         cbDocAccess1.SelectedItems.Clear()
+        ' The parties checked for the previous document are unchecked, and Secured follows.
+        For i As Integer = 0 To cbDocAccess1.Items.Count - 1
+            cbDocAccess1.SetItemChecked(i, False)
+        Next
+        SetSecurity()
 
 
         ' This runs while PublishFile still holds the previous path. ShowPanel("Closings")

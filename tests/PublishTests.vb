@@ -159,28 +159,56 @@ Public Class PublishTests
     End Sub
 
     <Fact>
+    Public Sub ARefusedPublishIsReportedAsAnError()
+        Dim first = NewDocument("first.txt")
+        Dim second = Path.Combine(Path.GetDirectoryName(first), "second.txt")
+        File.WriteAllText(second, "second")
+        Dim f = OpenWithSite(first, second)
+        PickClosing(f, "2026-0101 Smith Purchase - 12 Oak Lane")
+        Click(f.btnPubAttachement)
+        Click(f.btnAttachContinue)
+        ' The site no longer takes the password that the login checked.
+        GetType(Form1).GetField("Password", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, "changed")
+        Click(f.btnConfirmPublish)
+        Assert.Equal("Publish Error", f.lblPublishResults.Text)
+        Assert.Equal(Color.Red, f.lblPublishResults.ForeColor)
+        Assert.Equal({"N", "N"}, CType(f.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Published")))
+    End Sub
+
+    <Fact>
     Public Sub NextDocumentLoadsTheNextUnpublishedFile()
         Dim first = NewDocument("first.txt")
         Dim second = Path.Combine(Path.GetDirectoryName(first), "second.pdf")
+        Dim third = Path.Combine(Path.GetDirectoryName(first), "third.txt")
         File.WriteAllText(second, "second")
-        Dim f = OpenWithSite(first, second)
+        File.WriteAllText(third, "third")
+        Dim f = OpenWithSite(first, second, third)
         Assert.Equal("first", f.txtAttachTitle1.Text)
-        For Each expected In {"second", Nothing}
-            PickClosing(f, "2026-0101 Smith Purchase - 12 Oak Lane")
+        PickClosing(f, "2026-0101 Smith Purchase - 12 Oak Lane")
+        ' The first and the third document take the same template; the first adds a party.
+        For n = 0 To 2
             Click(f.btnPubAttachement)
+            f.dd_DocTemplate.SelectedValue = {1, 0, 1}(n)
+            If n = 0 Then f.cbDocAccess1.SetItemChecked(2, True) : RaiseClick(f.cbDocAccess1)
             Click(f.btnAttachContinue)
             Assert.True(f.btnNextDoc.Visible)
             Click(f.btnConfirmPublish)
-            If expected Is Nothing Then Exit For
+            If n = 2 Then Exit For
             Assert.True(f.btnNextDoc.Enabled)
             Click(f.btnNextDoc)
             Assert.True(f.PanelSelectClosing.Visible)
-            Assert.Equal(expected, f.txtAttachTitle1.Text)
-            Assert.Equal("Publishing: second.pdf", f.ToolStripStatusLabel1.Text)
-            Assert.Contains("Publishing as .pdf", f.lblPublishDocs.Text)
+            If n = 0 Then
+                Assert.Equal("second", f.txtAttachTitle1.Text)
+                Assert.Equal("Publishing: second.pdf", f.ToolStripStatusLabel1.Text)
+                Assert.Contains("Publishing as .pdf", f.lblPublishDocs.Text)
+            End If
         Next
-        Assert.Equal({"Y", "Y"}, CType(f.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Published")))
+        Assert.Equal({"Y", "Y", "Y"}, CType(f.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Published")))
         Assert.False(f.btnNextDoc.Enabled)
-        Assert.Equal({"first", "second"}, Site.Data().Tables("Document").Rows.Cast(Of DataRow).Select(Function(r) r("DocName")))
+        Dim docs = Site.Data().Tables("Document").Rows.Cast(Of DataRow)
+        Assert.Equal({"Signed Purchase Contract", "second", "Signed Purchase Contract"}, docs.Select(Function(r) r("DocName")))
+        Assert.Equal({"12,40,41", "", "12,40"}, docs.Select(Function(r) r("UserAcess").ToString))
+        Assert.Equal({"Y", "N", "Y"}, docs.Select(Function(r) r("IsSecure")))
+        Assert.Equal({"Y", "N", "Y"}, docs.Select(Function(r) r("DocNotify")))
     End Sub
 End Class
