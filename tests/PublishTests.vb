@@ -12,6 +12,17 @@ Public Class PublishTests
         RaiseClick(f.DG_FileList)
     End Sub
 
+    ''' <summary>
+    ''' Documents to publish together, in one folder as the Open dialog picks them.
+    ''' </summary>
+    Private Function NewDocuments(ParamArray names As String()) As String()
+        Dim folder = NewFolder()
+        For Each name In names
+            File.WriteAllText(Path.Combine(folder, name), name)
+        Next
+        Return names.Select(Function(name) Path.Combine(folder, name)).ToArray()
+    End Function
+
     Private Function Displays(f As Form1) As List(Of String)
         Return f.DG_FileList.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToList()
     End Function
@@ -160,10 +171,7 @@ Public Class PublishTests
 
     <Fact>
     Public Sub ARefusedPublishIsReportedAsAnError()
-        Dim first = NewDocument("first.txt")
-        Dim second = Path.Combine(Path.GetDirectoryName(first), "second.txt")
-        File.WriteAllText(second, "second")
-        Dim f = OpenWithSite(first, second)
+        Dim f = OpenWithSite(NewDocuments("first.txt", "second.txt"))
         PickClosing(f, "2026-0101 Smith Purchase - 12 Oak Lane")
         Click(f.btnPubAttachement)
         Click(f.btnAttachContinue)
@@ -177,12 +185,7 @@ Public Class PublishTests
 
     <Fact>
     Public Sub NextDocumentLoadsTheNextUnpublishedFile()
-        Dim first = NewDocument("first.txt")
-        Dim second = Path.Combine(Path.GetDirectoryName(first), "second.pdf")
-        Dim third = Path.Combine(Path.GetDirectoryName(first), "third.txt")
-        File.WriteAllText(second, "second")
-        File.WriteAllText(third, "third")
-        Dim f = OpenWithSite(first, second, third)
+        Dim f = OpenWithSite(NewDocuments("first.txt", "second.pdf", "third.txt"))
         Assert.Equal("first", f.txtAttachTitle1.Text)
         PickClosing(f, "2026-0101 Smith Purchase - 12 Oak Lane")
         ' The first and the third document take the same template; the first adds a party.
