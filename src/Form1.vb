@@ -1525,7 +1525,7 @@ Public Class Form1
         Return Replace(filename, Extension, "")
     End Function
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnAdditionalSites.Click
+    Private Sub btnAdditionalSites_Click(sender As Object, e As EventArgs) Handles btnAdditionalSites.Click
         Dim CS As New CS_Settings
         CS.Show()
 
@@ -1636,7 +1636,7 @@ Public Class Form1
     ''' <summary>
     ''' Only the primary login and URL are cleared. Slots 2 to 10 are kept.
     ''' </summary>
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btnEraseSettings.Click
+    Private Sub btnEraseSettings_Click(sender As Object, e As EventArgs) Handles btnEraseSettings.Click
         My.Settings.UserName = ""
         My.Settings.Password = ""
         My.Settings.WebsiteURL = ""
