@@ -53,8 +53,8 @@ Partial Class Form1
         Me.PanelSettings = New System.Windows.Forms.Panel()
         Me.cb_UseFileName = New System.Windows.Forms.CheckBox()
         Me.btnEraseSettings = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.btnSendTo = New System.Windows.Forms.Button()
+        Me.btnDesktopShortcut = New System.Windows.Forms.Button()
         Me.btnAdditionalSites = New System.Windows.Forms.Button()
         Me.cbSettingShowClosed = New System.Windows.Forms.ComboBox()
         Me.Label22 = New System.Windows.Forms.Label()
@@ -73,7 +73,7 @@ Partial Class Form1
         Me.PanelSelectClosing = New System.Windows.Forms.Panel()
         Me.btnSearch = New System.Windows.Forms.Button()
         Me.cbShowClosed = New System.Windows.Forms.CheckBox()
-        Me.Button4 = New System.Windows.Forms.Button()
+        Me.btnCloseClosings = New System.Windows.Forms.Button()
         Me.btnSettings = New System.Windows.Forms.Button()
         Me.btnPubAttachement = New System.Windows.Forms.Button()
         Me.Label10 = New System.Windows.Forms.Label()
@@ -100,7 +100,7 @@ Partial Class Form1
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DG_DocumentList = New System.Windows.Forms.DataGridView()
         Me.PanelAttachements.SuspendLayout()
         Me.TableAttachements.SuspendLayout()
         Me.PanelSettings.SuspendLayout()
@@ -109,7 +109,7 @@ Partial Class Form1
         Me.PanelPublish.SuspendLayout()
         Me.TableLayoutPanel3.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
-        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DG_DocumentList, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'PanelAttachements
@@ -410,8 +410,8 @@ Partial Class Form1
         '
         Me.PanelSettings.Controls.Add(Me.cb_UseFileName)
         Me.PanelSettings.Controls.Add(Me.btnEraseSettings)
-        Me.PanelSettings.Controls.Add(Me.Button2)
-        Me.PanelSettings.Controls.Add(Me.Button3)
+        Me.PanelSettings.Controls.Add(Me.btnSendTo)
+        Me.PanelSettings.Controls.Add(Me.btnDesktopShortcut)
         Me.PanelSettings.Controls.Add(Me.btnAdditionalSites)
         Me.PanelSettings.Controls.Add(Me.cbSettingShowClosed)
         Me.PanelSettings.Controls.Add(Me.Label22)
@@ -453,23 +453,23 @@ Partial Class Form1
         Me.btnEraseSettings.UseVisualStyleBackColor = True
         Me.btnEraseSettings.Visible = False
         '
-        'Button2
+        'btnSendTo
         '
-        Me.Button2.Location = New System.Drawing.Point(63, 332)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(380, 33)
-        Me.Button2.TabIndex = 20
-        Me.Button2.Text = "Add MiveNix Publish to ""Send To"" List"
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.btnSendTo.Location = New System.Drawing.Point(63, 332)
+        Me.btnSendTo.Name = "btnSendTo"
+        Me.btnSendTo.Size = New System.Drawing.Size(380, 33)
+        Me.btnSendTo.TabIndex = 20
+        Me.btnSendTo.Text = "Add MiveNix Publish to ""Send To"" List"
+        Me.btnSendTo.UseVisualStyleBackColor = False
         '
-        'Button3
+        'btnDesktopShortcut
         '
-        Me.Button3.Location = New System.Drawing.Point(63, 293)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(380, 33)
-        Me.Button3.TabIndex = 19
-        Me.Button3.Text = "Create Desktop Shortcut"
-        Me.Button3.UseVisualStyleBackColor = False
+        Me.btnDesktopShortcut.Location = New System.Drawing.Point(63, 293)
+        Me.btnDesktopShortcut.Name = "btnDesktopShortcut"
+        Me.btnDesktopShortcut.Size = New System.Drawing.Size(380, 33)
+        Me.btnDesktopShortcut.TabIndex = 19
+        Me.btnDesktopShortcut.Text = "Create Desktop Shortcut"
+        Me.btnDesktopShortcut.UseVisualStyleBackColor = False
         '
         'btnAdditionalSites
         '
@@ -615,7 +615,7 @@ Partial Class Form1
         Me.PanelSelectClosing.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.PanelSelectClosing.Controls.Add(Me.btnSearch)
         Me.PanelSelectClosing.Controls.Add(Me.cbShowClosed)
-        Me.PanelSelectClosing.Controls.Add(Me.Button4)
+        Me.PanelSelectClosing.Controls.Add(Me.btnCloseClosings)
         Me.PanelSelectClosing.Controls.Add(Me.btnSettings)
         Me.PanelSelectClosing.Controls.Add(Me.btnPubAttachement)
         Me.PanelSelectClosing.Controls.Add(Me.Label10)
@@ -648,17 +648,17 @@ Partial Class Form1
         Me.cbShowClosed.Text = "Include Closed"
         Me.cbShowClosed.UseVisualStyleBackColor = True
         '
-        'Button4
+        'btnCloseClosings
         '
-        Me.Button4.AutoSize = True
-        Me.Button4.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
-        Me.Button4.ForeColor = System.Drawing.Color.Black
-        Me.Button4.Location = New System.Drawing.Point(154, 3)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(115, 31)
-        Me.Button4.TabIndex = 2
-        Me.Button4.Text = "Cancel/Close"
-        Me.Button4.UseVisualStyleBackColor = False
+        Me.btnCloseClosings.AutoSize = True
+        Me.btnCloseClosings.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel, CType(0, Byte))
+        Me.btnCloseClosings.ForeColor = System.Drawing.Color.Black
+        Me.btnCloseClosings.Location = New System.Drawing.Point(154, 3)
+        Me.btnCloseClosings.Name = "btnCloseClosings"
+        Me.btnCloseClosings.Size = New System.Drawing.Size(115, 31)
+        Me.btnCloseClosings.TabIndex = 2
+        Me.btnCloseClosings.Text = "Cancel/Close"
+        Me.btnCloseClosings.UseVisualStyleBackColor = False
         '
         'btnSettings
         '
@@ -985,14 +985,14 @@ Partial Class Form1
         Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
         Me.ToolStripStatusLabel1.Size = New System.Drawing.Size(0, 17)
         '
-        'DataGridView1
+        'DG_DocumentList
         '
-        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(10, 544)
-        Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(499, 105)
-        Me.DataGridView1.TabIndex = 41
-        Me.DataGridView1.Visible = False
+        Me.DG_DocumentList.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DG_DocumentList.Location = New System.Drawing.Point(10, 544)
+        Me.DG_DocumentList.Name = "DG_DocumentList"
+        Me.DG_DocumentList.Size = New System.Drawing.Size(499, 105)
+        Me.DG_DocumentList.TabIndex = 41
+        Me.DG_DocumentList.Visible = False
         '
         'Form1
         '
@@ -1000,7 +1000,7 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(537, 549)
-        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.DG_DocumentList)
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.PanelSettings)
         Me.Controls.Add(Me.PanelPublish)
@@ -1025,7 +1025,7 @@ Partial Class Form1
         Me.TableLayoutPanel3.PerformLayout()
         Me.StatusStrip1.ResumeLayout(False)
         Me.StatusStrip1.PerformLayout()
-        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DG_DocumentList, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -1072,7 +1072,7 @@ Partial Class Form1
     Friend WithEvents PanelSelectClosing As Panel
     Friend WithEvents btnSearch As Button
     Friend WithEvents cbShowClosed As CheckBox
-    Friend WithEvents Button4 As Button
+    Friend WithEvents btnCloseClosings As Button
     Friend WithEvents btnSettings As Button
     Friend WithEvents btnPubAttachement As Button
     Friend WithEvents Label10 As Label
@@ -1100,9 +1100,9 @@ Partial Class Form1
     Friend WithEvents Label2 As Label
     Friend WithEvents btnAdditionalSites As Button
     Friend WithEvents btnNextDoc As Button
-    Friend WithEvents Button3 As Button
-    Friend WithEvents Button2 As Button
+    Friend WithEvents btnDesktopShortcut As Button
+    Friend WithEvents btnSendTo As Button
     Friend WithEvents btnEraseSettings As Button
-    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents DG_DocumentList As DataGridView
     Friend WithEvents cb_UseFileName As CheckBox
 End Class

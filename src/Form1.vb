@@ -894,7 +894,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub btnCloseClosings_Click(sender As Object, e As EventArgs) Handles btnCloseClosings.Click
         ClosePublish()
     End Sub
     Public Sub ClosePublish()
@@ -1370,7 +1370,7 @@ Public Class Form1
         End Try
 
         Try
-            DataGridView1.DataSource = FilesDS.Tables(0)
+            DG_DocumentList.DataSource = FilesDS.Tables(0)
         Catch ex As Exception
 
         End Try
@@ -1600,7 +1600,7 @@ Public Class Form1
         Next
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub btnDesktopShortcut_Click(sender As Object, e As EventArgs) Handles btnDesktopShortcut.Click
         ' WScript.Shell is late-bound COM. The target must match the executable's real file name
         ' for the shortcut to work.
         Dim TmpShort As Object = CreateObject("WScript.Shell")
@@ -1617,7 +1617,7 @@ Public Class Form1
     ''' <summary>
     ''' Send To passes the chosen files as command-line arguments, which Form1_Load queues.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub btnSendTo_Click(sender As Object, e As EventArgs) Handles btnSendTo.Click
         Dim TmpShort As Object = CreateObject("WScript.Shell")
         Dim TmpDesktop As String = Environment.GetFolderPath(Environment.SpecialFolder.SendTo) + "\MiveNix Publish.lnk"
 

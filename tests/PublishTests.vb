@@ -180,7 +180,7 @@ Public Class PublishTests
         Click(f.btnConfirmPublish)
         Assert.Equal("Publish Error", f.lblPublishResults.Text)
         Assert.Equal(Color.Red, f.lblPublishResults.ForeColor)
-        Assert.Equal({"N", "N"}, CType(f.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Published")))
+        Assert.Equal({"N", "N"}, CType(f.DG_DocumentList.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Published")))
     End Sub
 
     <Fact>
@@ -206,7 +206,7 @@ Public Class PublishTests
                 Assert.Contains("Publishing as .pdf", f.lblPublishDocs.Text)
             End If
         Next
-        Assert.Equal({"Y", "Y", "Y"}, CType(f.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Published")))
+        Assert.Equal({"Y", "Y", "Y"}, CType(f.DG_DocumentList.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Published")))
         Assert.False(f.btnNextDoc.Enabled)
         Dim docs = Site.Data().Tables("Document").Rows.Cast(Of DataRow)
         Assert.Equal({"Signed Purchase Contract", "second", "Signed Purchase Contract"}, docs.Select(Function(r) r("DocName")))

@@ -36,7 +36,7 @@ Public Class StartTests
         Finally
             SetCommandLine()
         End Try
-        Dim queue = CType(f.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow)
+        Dim queue = CType(f.DG_DocumentList.DataSource, DataTable).Rows.Cast(Of DataRow)
         Assert.Equal({first, second}, queue.Select(Function(r) r("FileName")))
         Assert.Equal({"N", "N"}, queue.Select(Function(r) r("Published")))
         Assert.Equal("Publishing: first.txt", f.ToolStripStatusLabel1.Text)
@@ -52,7 +52,7 @@ Public Class StartTests
         Dim sendTo = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.SendTo).Replace("\", "/") & "/", "MiveNix Publish.lnk")
         For Each shortcut In {desktop, sendTo}
             File.Delete(shortcut)
-            Click(If(shortcut = desktop, f.Button3, f.Button2))
+            Click(If(shortcut = desktop, f.btnDesktopShortcut, f.btnSendTo))
             Assert.Contains("TargetPath=" & Application.StartupPath & "\MiveNix Publish Document.exe", File.ReadAllText(shortcut))
             File.Delete(shortcut)
         Next
