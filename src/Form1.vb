@@ -74,7 +74,6 @@ Public Class Form1
             End Try
 
             Dim SvcMiveNix As New CS_Outlook2019
-            Dim Rtn As DataSet
             SvcMiveNix.Url = WSUrl & "/CS_Outlook2019.asmx"
 
             ' The login is checked only once per session and UserValidated caches the result. On
@@ -91,7 +90,6 @@ Public Class Form1
                     UserValidated = True
                 End If
             End If
-            Dim BindData As DataSet = Nothing
             Dim ErrNbr As Integer = -1
             Dim ErrDsc As String = ""
             Dim Sel_FileNbr As String = ""
@@ -101,7 +99,7 @@ Public Class Form1
             End If
             ' The file-list call takes "Y" or "N" for closed files, not a Boolean.
             If cbShowClosed.Checked = True Then SearchShowClosed = "Y"
-            Dim Cinf As Boolean = SvcMiveNix.GetFileList(Username, Password, Sel_FileNbr, SearchShowClosed, ErrNbr, ErrDsc, MyFiles)
+            SvcMiveNix.GetFileList(Username, Password, Sel_FileNbr, SearchShowClosed, ErrNbr, ErrDsc, MyFiles)
             ' Only the designer columns show: hidden Closing_id, PrimaryDisplay and hidden
             ' General_File_Nbr. SetClosing reads Cells(0) and Cells(1) by position, so this column
             ' order must not change.
@@ -166,8 +164,6 @@ Public Class Form1
         Dim DocInfo As String = ""
         lblPublishDocs.Text = ""
 
-        Dim DocType As String = "Document"
-        If DocInfo.Length > 0 Then DocInfo += vbCrLf
         DocInfo += txtAttachTitle1.Text & vbCrLf
         Dim i As Integer
         ' Any checked party forces the Secured flag on, matching what SetSecurity does.
@@ -351,9 +347,7 @@ Public Class Form1
             newDr("Title") = "No Task Selected"
             TaskList.Tables(0).Rows.Add(newDr)
             If SBC = True Then
-                Dim TlsTable As DataTable
-                TlsTable = TaskList.Tables(0)
-                Me.cbCompleteTask1.DataSource = TlsTable
+                Me.cbCompleteTask1.DataSource = TaskList.Tables(0)
                 cbCompleteTask1.SelectedValue = 0
             End If
 
@@ -1074,7 +1068,6 @@ Public Class Form1
             cbAttachSecure.Enabled = False
         End If
         Dim i As Integer
-        Dim CheckedItems As String = "Checked Items:" + vbCrLf
         Dim SecItems As String = ""
         For i = 0 To cbDocAccess1.Items.Count - 1
             If cbDocAccess1.GetItemChecked(i) Then
@@ -1172,7 +1165,6 @@ Public Class Form1
             ' The whole file is read into memory and sent in a single call. A read failure is
             ' caught below as "Publish Error".
             Dim AttContent As Byte() = File.ReadAllBytes(PublishFile)
-            Dim ClosStrId As String = Sel_closing_id
             Dim ErrNbr As Integer = -1
             Dim ErrDsc As String = ""
             ' A secured document is sent with InternalOnly "Y".
@@ -1317,14 +1309,12 @@ Public Class Form1
             ' file is queued as unpublished. The first becomes PublishFile while DocCnt is still
             ' 1, and a repeat of that path is skipped.
             If My.Application.CommandLineArgs.Count = 1 Then
-                Dim i As Integer = 0
                 For Each arg As String In My.Application.CommandLineArgs
                     Dim ccvFile As String = arg.ToString
                     If System.IO.File.Exists(ccvFile) = True And ccvFile <> PublishFile Then
                         If DocCnt = 1 Then
                             PublishFile = ccvFile
                         End If
-                        Dim dRowTmp As DataRow = FilesDS.DocumentList.DataSet.Tables(0).NewRow
                         Dim dRow As DataRow = FilesDS.DocumentList.DataSet.Tables(0).NewRow
                         DocCnt += 1
                         dRow("FileName") = ccvFile
@@ -1343,7 +1333,6 @@ Public Class Form1
         End Try
         Try
             If My.Application.CommandLineArgs.Count > 1 Then
-                Dim i As Integer = 0
                 For Each arg As String In My.Application.CommandLineArgs
 
                     Dim ccvFile As String = arg.ToString
@@ -1351,7 +1340,6 @@ Public Class Form1
                         If DocCnt = 1 Then
                             PublishFile = ccvFile
                         End If
-                        Dim dRowTmp As DataRow = FilesDS.DocumentList.DataSet.Tables(0).NewRow
                         Dim dRow As DataRow = FilesDS.DocumentList.DataSet.Tables(0).NewRow
                         DocCnt += 1
                         dRow("FileName") = ccvFile
@@ -1449,7 +1437,6 @@ Public Class Form1
                             For Each arg As String In OpenFileDialog1.FileNames
                                 Dim ccvFile As String = arg
                                 If System.IO.File.Exists(ccvFile) = True Then
-                                    FilesDS.DocumentList.DataSet.Tables(0).NewRow()
                                     DocCnt += 1
                                     Dim drow As DataRow = FilesDS.DocumentList.DataSet.Tables(0).NewRow
                                     drow("FileName") = ccvFile

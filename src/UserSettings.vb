@@ -186,7 +186,6 @@ Public Class UserSettings
     Private Sub txtSiteURL_LostFocus(sender As Object, e As EventArgs) Handles txtSiteURL.LostFocus
         '---if it already has a value, treat as overwrite
         Sites(SelectedSite).SiteURL = txtSiteURL.Text
-        Dim sindex As Integer = SelectedSite
         '---repopulate the combo
         cbx_website.Items.Clear()
         For Each s In Sites
