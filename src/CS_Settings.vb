@@ -170,7 +170,7 @@ Public Class CS_Settings
 
             Dim ss As String = My.Settings.UserName
             If ss IsNot Nothing Then
-                If ss.ToString.Length > 0 Then
+                If ss.Length > 0 Then
 
                     ss = My.Settings.WebsiteURL
                     If ss IsNot Nothing Then

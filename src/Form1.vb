@@ -360,32 +360,32 @@ Public Class Form1
         Try
             ' If any of these settings is Nothing, the exception ends the count at the sites
             ' already seen.
-            If My.Settings.WebsiteURL2.ToString.Length > 0 Then
-                If My.Settings.WebsiteURL2.ToString.ToLower.Contains("https://") = True Then WebsiteCount += 1
+            If My.Settings.WebsiteURL2.Length > 0 Then
+                If My.Settings.WebsiteURL2.ToLower.Contains("https://") = True Then WebsiteCount += 1
             End If
-            If My.Settings.WebsiteURL3.ToString.Length > 0 Then
-                If My.Settings.WebsiteURL3.ToString.ToLower.Contains("https://") = True Then WebsiteCount += 1
+            If My.Settings.WebsiteURL3.Length > 0 Then
+                If My.Settings.WebsiteURL3.ToLower.Contains("https://") = True Then WebsiteCount += 1
             End If
-            If My.Settings.WebsiteURL4.ToString.Length > 0 Then
-                If My.Settings.WebsiteURL4.ToString.ToLower.Contains("https://") = True Then WebsiteCount += 1
+            If My.Settings.WebsiteURL4.Length > 0 Then
+                If My.Settings.WebsiteURL4.ToLower.Contains("https://") = True Then WebsiteCount += 1
             End If
-            If My.Settings.WebsiteURL5.ToString.Length > 0 Then
-                If My.Settings.WebsiteURL5.ToString.ToLower.Contains("https://") = True Then WebsiteCount += 1
+            If My.Settings.WebsiteURL5.Length > 0 Then
+                If My.Settings.WebsiteURL5.ToLower.Contains("https://") = True Then WebsiteCount += 1
             End If
-            If My.Settings.WebsiteURL6.ToString.Length > 0 Then
-                If My.Settings.WebsiteURL6.ToString.ToLower.Contains("https://") = True Then WebsiteCount += 1
+            If My.Settings.WebsiteURL6.Length > 0 Then
+                If My.Settings.WebsiteURL6.ToLower.Contains("https://") = True Then WebsiteCount += 1
             End If
-            If My.Settings.WebsiteURL7.ToString.Length > 0 Then
-                If My.Settings.WebsiteURL7.ToString.ToLower.Contains("https://") = True Then WebsiteCount += 1
+            If My.Settings.WebsiteURL7.Length > 0 Then
+                If My.Settings.WebsiteURL7.ToLower.Contains("https://") = True Then WebsiteCount += 1
             End If
-            If My.Settings.WebsiteURL8.ToString.Length > 0 Then
-                If My.Settings.WebsiteURL8.ToString.ToLower.Contains("https://") = True Then WebsiteCount += 1
+            If My.Settings.WebsiteURL8.Length > 0 Then
+                If My.Settings.WebsiteURL8.ToLower.Contains("https://") = True Then WebsiteCount += 1
             End If
-            If My.Settings.WebsiteURL9.ToString.Length > 0 Then
-                If My.Settings.WebsiteURL9.ToString.ToLower.Contains("https://") = True Then WebsiteCount += 1
+            If My.Settings.WebsiteURL9.Length > 0 Then
+                If My.Settings.WebsiteURL9.ToLower.Contains("https://") = True Then WebsiteCount += 1
             End If
-            If My.Settings.WebsiteURL10.ToString.Length > 0 Then
-                If My.Settings.WebsiteURL10.ToString.ToLower.Contains("https://") = True Then WebsiteCount += 1
+            If My.Settings.WebsiteURL10.Length > 0 Then
+                If My.Settings.WebsiteURL10.ToLower.Contains("https://") = True Then WebsiteCount += 1
             End If
         Catch ex As Exception
 
@@ -460,7 +460,7 @@ Public Class Form1
 
             End Try
         End If
-        If My.Settings.UserName.ToString.ToLower = "sysadmin" Then
+        If My.Settings.UserName.ToLower = "sysadmin" Then
 
             btnEraseSettings.Visible = True
         End If
@@ -514,7 +514,7 @@ Public Class Form1
         Try
             My.Settings.Upgrade()
             If My.Settings.UserName IsNot Nothing Then
-                If My.Settings.UserName.ToString.Length > 0 Then
+                If My.Settings.UserName.Length > 0 Then
                     txtUsername.Text = My.Settings.UserName
                     txtPassword.Text = My.Settings.Password
                     If My.Settings.WebsiteURL IsNot Nothing Then txtWebsiteURL.Text = My.Settings.WebsiteURL
@@ -573,7 +573,7 @@ Public Class Form1
     Public Sub SetSite(ByVal SiteURL As String)
         Try
             If My.Settings.WebsiteURL.Length > 0 Then
-                If My.Settings.WebsiteURL.ToString = SiteURL Then
+                If My.Settings.WebsiteURL = SiteURL Then
                     txtUsername.Text = My.Settings.UserName
                     txtPassword.Text = My.Settings.Password
                     txtWebsiteURL.Text = My.Settings.WebsiteURL
@@ -585,7 +585,7 @@ Public Class Form1
         End Try
         Try
             If My.Settings.WebsiteURL2.Length > 0 Then
-                If My.Settings.WebsiteURL2.ToString = SiteURL Then
+                If My.Settings.WebsiteURL2 = SiteURL Then
                     txtUsername.Text = My.Settings.UserName2
                     txtPassword.Text = My.Settings.Password2
                     txtWebsiteURL.Text = My.Settings.WebsiteURL2
@@ -598,7 +598,7 @@ Public Class Form1
         End Try
         Try
             If My.Settings.WebsiteURL3.Length > 0 Then
-                If My.Settings.WebsiteURL3.ToString = SiteURL Then
+                If My.Settings.WebsiteURL3 = SiteURL Then
                     txtUsername.Text = My.Settings.UserName3
                     txtPassword.Text = My.Settings.Password3
                     txtWebsiteURL.Text = My.Settings.WebsiteURL3
@@ -611,7 +611,7 @@ Public Class Form1
         End Try
         Try
             If My.Settings.WebsiteURL4.Length > 0 Then
-                If My.Settings.WebsiteURL4.ToString = SiteURL Then
+                If My.Settings.WebsiteURL4 = SiteURL Then
                     txtUsername.Text = My.Settings.UserName4
                     txtPassword.Text = My.Settings.Password4
                     txtWebsiteURL.Text = My.Settings.WebsiteURL4
@@ -624,7 +624,7 @@ Public Class Form1
         End Try
         Try
             If My.Settings.WebsiteURL5.Length > 0 Then
-                If My.Settings.WebsiteURL5.ToString = SiteURL Then
+                If My.Settings.WebsiteURL5 = SiteURL Then
                     txtUsername.Text = My.Settings.UserName5
                     txtPassword.Text = My.Settings.Password5
                     txtWebsiteURL.Text = My.Settings.WebsiteURL5
@@ -637,7 +637,7 @@ Public Class Form1
         End Try
         Try
             If My.Settings.WebsiteURL6.Length > 0 Then
-                If My.Settings.WebsiteURL6.ToString = SiteURL Then
+                If My.Settings.WebsiteURL6 = SiteURL Then
                     txtUsername.Text = My.Settings.UserName6
                     txtPassword.Text = My.Settings.Password6
                     txtWebsiteURL.Text = My.Settings.WebsiteURL6
@@ -650,7 +650,7 @@ Public Class Form1
         End Try
         Try
             If My.Settings.WebsiteURL7.Length > 0 Then
-                If My.Settings.WebsiteURL7.ToString = SiteURL Then
+                If My.Settings.WebsiteURL7 = SiteURL Then
                     txtUsername.Text = My.Settings.UserName7
                     txtPassword.Text = My.Settings.Password7
                     txtWebsiteURL.Text = My.Settings.WebsiteURL7
@@ -663,7 +663,7 @@ Public Class Form1
         End Try
         Try
             If My.Settings.WebsiteURL8.Length > 0 Then
-                If My.Settings.WebsiteURL8.ToString = SiteURL Then
+                If My.Settings.WebsiteURL8 = SiteURL Then
                     txtUsername.Text = My.Settings.UserName8
                     txtPassword.Text = My.Settings.Password8
                     txtWebsiteURL.Text = My.Settings.WebsiteURL8
@@ -676,7 +676,7 @@ Public Class Form1
         End Try
         Try
             If My.Settings.WebsiteURL9.Length > 0 Then
-                If My.Settings.WebsiteURL9.ToString = SiteURL Then
+                If My.Settings.WebsiteURL9 = SiteURL Then
                     txtUsername.Text = My.Settings.UserName9
                     txtPassword.Text = My.Settings.Password9
                     txtWebsiteURL.Text = My.Settings.WebsiteURL9
@@ -689,7 +689,7 @@ Public Class Form1
         End Try
         Try
             If My.Settings.WebsiteURL10.Length > 0 Then
-                If My.Settings.WebsiteURL10.ToString = SiteURL Then
+                If My.Settings.WebsiteURL10 = SiteURL Then
                     txtUsername.Text = My.Settings.UserName10
                     txtPassword.Text = My.Settings.Password10
                     txtWebsiteURL.Text = My.Settings.WebsiteURL10
@@ -711,7 +711,7 @@ Public Class Form1
             SvcMiveNix.Url = txtWebsiteURL.Text & "/CS_Outlook2019.asmx"
             ' HTTPS is required unless the URL contains "local" anywhere, in any case.
             If txtWebsiteURL.Text.ToLower.Contains("local") = False Then
-                If txtWebsiteURL.Text.ToString.ToLower.Contains("https://") = False Then
+                If txtWebsiteURL.Text.ToLower.Contains("https://") = False Then
                     lblSettingMsg.Text = "Website URL must using HTTPS"
                     lblSettingMsg.ForeColor = Color.Red
                     ShowPanel("Settings")
@@ -922,8 +922,8 @@ Public Class Form1
                 ' txtDocTemplate is hidden and holds the id of the template last applied. When the
                 ' event fires again for the same template, this exit keeps the user's edits to
                 ' title, notify, notes and task.
-                If IsNumeric(txtDocTemplate.Text.ToString) Then
-                    If dd_DocTemplate.SelectedValue = txtDocTemplate.Text.ToString Then
+                If IsNumeric(txtDocTemplate.Text) Then
+                    If dd_DocTemplate.SelectedValue = txtDocTemplate.Text Then
                         Exit Sub
                     End If
                 End If
@@ -970,7 +970,7 @@ Public Class Form1
                         cbCompleteTask1.SelectedIndex = cbCompleteTask1.Items.Count - 1
                         Dim drv As DataRowView = cbCompleteTask1.Items.Item(i)
                         Dim EventName As String = drv.Item("Title")
-                        If EventName.ToString.ToLower = LinkEvent.ToString.ToLower Then
+                        If EventName.ToLower = LinkEvent.ToLower Then
                             cbCompleteTask1.SelectedIndex = i
                             Exit For
                         End If
@@ -1310,7 +1310,7 @@ Public Class Form1
             ' 1, and a repeat of that path is skipped.
             If My.Application.CommandLineArgs.Count = 1 Then
                 For Each arg As String In My.Application.CommandLineArgs
-                    Dim ccvFile As String = arg.ToString
+                    Dim ccvFile As String = arg
                     If System.IO.File.Exists(ccvFile) = True And ccvFile <> PublishFile Then
                         If DocCnt = 1 Then
                             PublishFile = ccvFile
@@ -1335,7 +1335,7 @@ Public Class Form1
             If My.Application.CommandLineArgs.Count > 1 Then
                 For Each arg As String In My.Application.CommandLineArgs
 
-                    Dim ccvFile As String = arg.ToString
+                    Dim ccvFile As String = arg
                     If System.IO.File.Exists(ccvFile) = True And ccvFile <> PublishFile Then
                         If DocCnt = 1 Then
                             PublishFile = ccvFile

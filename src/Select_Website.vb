@@ -97,7 +97,7 @@ Public Class Select_Website
         For Each s In Sites
             ' Lower-casing first makes the prefix test case-insensitive. Sites with any other
             ' scheme stay in Sites but get no row, so they can never be picked.
-            If s.SiteURL.ToString.ToLower.StartsWith("https://") Then
+            If s.SiteURL.ToLower.StartsWith("https://") Then
                 Dim row1 As DataRow = data.NewRow()
                 row1("SiteURL") = s.SiteURL
                 row1("SiteName") = s.SiteName

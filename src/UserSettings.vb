@@ -104,7 +104,7 @@ Public Class UserSettings
                     WS4.Url = Site.SiteURL & "/CS_Outlook2019.asmx"
                     ' Any URL containing "local" in any case skips the HTTPS check.
                     If Not Site.SiteURL.ToLower.Contains("local") Then
-                        If Not Site.SiteURL.ToString.ToLower.Contains("https://") Then '---must have https for security reasons
+                        If Not Site.SiteURL.ToLower.Contains("https://") Then '---must have https for security reasons
                             SettingMsg = Site.SiteURL & " - URL must use HTTPS"
                             SettingsValid = False
                             Exit Sub
