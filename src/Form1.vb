@@ -1140,7 +1140,6 @@ Public Class Form1
         lblPublishResults.Text = ""
         btnConfirmPublish.Enabled = False
         btnPublishBack.Enabled = False
-        lblPublishResults.Text = ""
         lblPublishResults.ForeColor = Color.Green
         Try
             Dim SvcMiveNix As New CS_Outlook2019
@@ -1211,14 +1210,12 @@ Public Class Form1
                 lblPublish1.ForeColor = Color.Green
                 lbDP.ForeColor = Color.Green
                 lblPublishInfo.ForeColor = Color.Green
-                lblPublishDocs.ForeColor = Color.Green
             Else
                 lblPublishResults.Text = "Publish Error"
                 lblPublishResults.ForeColor = Color.Red
                 ToolStripStatusLabel1.Text = "Publish Error"
                 Exit Sub
             End If
-            lblPublishResults.Text = ccvName
             ToolStripStatusLabel1.Text = "Publish Complete: " + ccvName
             lblPublishResults.Text = "Publish Complete: " + ccvName
             lblPubMsg.Text = "Publish Complete - click Close to Exit"
@@ -1534,7 +1531,6 @@ Public Class Form1
         Label2.ForeColor = Color.Black
         lblPublish1.ForeColor = Color.Black
         lbDP.ForeColor = Color.Black
-        lblPublishResults.ForeColor = Color.Black
         ' Resetting to the placeholder values 0 clears the template and task carried over from the
         ' previous document. The last applied template is forgotten too, so picking it again
         ' applies its defaults.
