@@ -16,8 +16,8 @@ Public Class CS_Settings
 
         UserSettings1.LoadSites()
 
-        Dim ss As String = My.Settings.UserName
-        If ss IsNot Nothing Then
+        Dim UserName As String = My.Settings.UserName
+        If UserName IsNot Nothing Then
             ' The value is stored as a string, and only an exact match with "True" turns the
             ' option on.
             If My.Settings.DefaultShowClosed = "True" Then
@@ -168,15 +168,11 @@ Public Class CS_Settings
             ' non-empty user name came across.
             My.Settings.Upgrade()
 
-            Dim ss As String = My.Settings.UserName
-            If ss IsNot Nothing Then
-                If ss.Length > 0 Then
+            Dim UserName As String = My.Settings.UserName
+            If UserName IsNot Nothing Then
+                If UserName.Length > 0 Then
 
-                    ss = My.Settings.WebsiteURL
-                    If ss IsNot Nothing Then
-                    End If
-
-                    If My.Settings.DefaultShowClosed Is Nothing = False Then
+                    If My.Settings.DefaultShowClosed IsNot Nothing Then
                         If My.Settings.DefaultShowClosed = "True" Then
                             DefaultShowClosed = True
                         Else

@@ -100,8 +100,8 @@ Public Class UserSettings
             If Site.SiteURL <> "WEBSITE URL" Then
                 '---webservice settings (enter url) 
                 Try
-                    Dim WS4 As New CS_Document.MiveNix.CS_Outlook2019()
-                    WS4.Url = Site.SiteURL & "/CS_Outlook2019.asmx"
+                    Dim SvcMiveNix As New CS_Document.MiveNix.CS_Outlook2019()
+                    SvcMiveNix.Url = Site.SiteURL & "/CS_Outlook2019.asmx"
                     ' Any URL containing "local" in any case skips the HTTPS check.
                     If Not Site.SiteURL.ToLower.Contains("local") Then
                         If Not Site.SiteURL.ToLower.Contains("https://") Then '---must have https for security reasons
@@ -132,7 +132,7 @@ Public Class UserSettings
 
                     ' The login call comes after the local checks, so no request is made for a
                     ' site already rejected by URL or name.
-                    validated = WS4.ckUserLogin(Site.SiteUsername, Site.SitePassword, Msg)
+                    validated = SvcMiveNix.ckUserLogin(Site.SiteUsername, Site.SitePassword, Msg)
                     If Not validated Then
                         SettingMsg = Site.SiteURL & " - User Credentials not valid"
                         SettingsValid = False
