@@ -1,6 +1,6 @@
 ''' <summary>
-''' Jobs 5 to 8: finding the file, describing the document, publishing it and going on to the next
-''' one, against the service stand-in.
+''' Finding the file, describing the document, publishing it and going on to the next one, against
+''' the service stand-in.
 ''' </summary>
 Public Class PublishTests
     Inherits ServiceTest

@@ -2,7 +2,7 @@ Imports System.ServiceModel
 Imports CS_Document.CS_Outlook
 
 ''' <summary>
-''' Job 12: the CS_Outlook service client, built with a binding and the service's address.
+''' The CS_Outlook service client, built with a binding and the service's address.
 ''' </summary>
 Public Class ServiceClientTests
     Inherits ServiceTest

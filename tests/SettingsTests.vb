@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 2: the account settings on Form1's Settings panel, against the service stand-in.
+''' The account settings on Form1's Settings panel, against the service stand-in.
 ''' </summary>
 Public Class SettingsTests
     Inherits ServiceTest

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Jobs 9 and 10: the additional sites (CS_Settings with UserSettings) and picking the site at
-''' the start (Select_Website).
+''' The additional sites (CS_Settings with UserSettings) and picking the site at the start
+''' (Select_Website).
 ''' </summary>
 Public Class SitesTests
     Inherits ServiceTest

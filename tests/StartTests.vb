@@ -1,8 +1,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Jobs 1, 3, 4 and 11: the start, choosing the document, files from the command line, and the
-''' shortcut buttons.
+''' The start, choosing the document, files from the command line, and the shortcut buttons.
 ''' </summary>
 Public Class StartTests
     Inherits ServiceTest
