@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Public Class CS_Settings
 
     Dim DefaultShowClosed As Boolean = False

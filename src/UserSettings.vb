@@ -1,4 +1,3 @@
-Imports System.IO
 ''' <summary>
 ''' Settings panel for up to ten publishing sites. Sites, the cbx_website items and the numbered
 ''' My.Settings slots share one index, so slot N is always Sites(N-1) and combo item N-1.
