@@ -1157,8 +1157,6 @@ Public Class Form1
                     UserValidated = True
                 End If
             End If
-            Dim ccvName As String = ""
-            Dim TmpSaveId As String = ""
             Dim ClosId As Integer = Sel_closing_id
             Dim AttTitle As String = txtAttachTitle1.Text
             ' The whole file is read into memory and sent in a single call. A read failure is
@@ -1197,15 +1195,9 @@ Public Class Form1
             If cbConvertPDF.Checked = True Then ConvToPDF = "True"
             Dim notes As String = txtNotes1.Text
             Dim SBC As Boolean = SvcMiveNix.AddDocument(Username, Password, ClosId, AttTitle, AttContent, extension, DocTemplateID, InternalOnly, TaskLinkId, notes, TmpLockedUsers, Notify, ConvToPDF, ErrNbr, ErrDsc)
-            ' A True result with a positive ErrNbr is success. It is recorded in TmpSaveId and the
-            ' summary turns green. Anything else is shown as a publish error and the file stays queued.
+            ' A True result with a positive ErrNbr is success, and the summary turns green. Anything
+            ' else is shown as a publish error and the file stays queued.
             If SBC = True And ErrNbr > 0 Then
-                If TmpSaveId.Length > 0 Then
-                    TmpSaveId += ","
-                    ccvName += ", "
-                End If
-                ccvName += AttTitle
-                TmpSaveId += ErrNbr.ToString
                 lblPublishDocs.ForeColor = Color.Green
                 lblPublish1.ForeColor = Color.Green
                 lbDP.ForeColor = Color.Green
@@ -1216,8 +1208,8 @@ Public Class Form1
                 ToolStripStatusLabel1.Text = "Publish Error"
                 Exit Sub
             End If
-            ToolStripStatusLabel1.Text = "Publish Complete: " + ccvName
-            lblPublishResults.Text = "Publish Complete: " + ccvName
+            ToolStripStatusLabel1.Text = "Publish Complete: " + AttTitle
+            lblPublishResults.Text = "Publish Complete: " + AttTitle
             lblPubMsg.Text = "Publish Complete - click Close to Exit"
             bntPubComplete.Text = "Close"
             Try
@@ -1587,11 +1579,11 @@ Public Class Form1
         ' WScript.Shell is late-bound COM. The target must match the executable's real file name
         ' for the shortcut to work.
         Dim TmpShort As Object = CreateObject("WScript.Shell")
-        Dim TmpDesktop As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) + "\MiveNix Publish.lnk"
+        Dim ShortcutPath As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) + "\MiveNix Publish.lnk"
 
         Dim targetpath As String = Application.StartupPath + "\MiveNix Publish Document.exe"
 
-        Dim objshortcut As Object = TmpShort.CreateShortcut(TmpDesktop)
+        Dim objshortcut As Object = TmpShort.CreateShortcut(ShortcutPath)
 
         objshortcut.TargetPath = targetpath
         objshortcut.Save()
@@ -1602,11 +1594,11 @@ Public Class Form1
     ''' </summary>
     Private Sub btnSendTo_Click(sender As Object, e As EventArgs) Handles btnSendTo.Click
         Dim TmpShort As Object = CreateObject("WScript.Shell")
-        Dim TmpDesktop As String = Environment.GetFolderPath(Environment.SpecialFolder.SendTo) + "\MiveNix Publish.lnk"
+        Dim ShortcutPath As String = Environment.GetFolderPath(Environment.SpecialFolder.SendTo) + "\MiveNix Publish.lnk"
 
         Dim targetpath As String = Application.StartupPath + "\MiveNix Publish Document.exe"
 
-        Dim objshortcut As Object = TmpShort.CreateShortcut(TmpDesktop)
+        Dim objshortcut As Object = TmpShort.CreateShortcut(ShortcutPath)
 
         objshortcut.TargetPath = targetpath
         objshortcut.Save()

@@ -120,10 +120,6 @@ Public Class Select_Website
             _SelectedSite = DG_SiteList.SelectedRows(0).Cells(0).Value
             _SelectedName = DG_SiteList.SelectedRows(0).Cells(1).Value
             Me.Close()
-
-        Else
-
-
         End If
     End Sub
 End Class
