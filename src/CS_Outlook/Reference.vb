@@ -266,10 +266,6 @@ Namespace CS_Outlook
         End Sub
     End Class
     
-End Namespace
-
-Namespace CS_Outlook
-    
     ''' <summary>
     ''' Request body for GetClosingParties. With IsWrapped these members are serialized inside a
     ''' single GetClosingParties element in the tempuri.org namespace. The wrapper name, namespace
