@@ -94,7 +94,7 @@ Partial Class Form1
         Me.lbDP = New System.Windows.Forms.Label()
         Me.lblPublishDocs = New System.Windows.Forms.Label()
         Me.lblPubMsg = New System.Windows.Forms.Label()
-        Me.bntPubComplete = New System.Windows.Forms.Button()
+        Me.btnPubComplete = New System.Windows.Forms.Button()
         Me.btnConfirmPublish = New System.Windows.Forms.Button()
         Me.btnPublishBack = New System.Windows.Forms.Button()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
@@ -791,7 +791,7 @@ Partial Class Form1
         Me.PanelPublish.Controls.Add(Me.btnNextDoc)
         Me.PanelPublish.Controls.Add(Me.TableLayoutPanel3)
         Me.PanelPublish.Controls.Add(Me.lblPubMsg)
-        Me.PanelPublish.Controls.Add(Me.bntPubComplete)
+        Me.PanelPublish.Controls.Add(Me.btnPubComplete)
         Me.PanelPublish.Controls.Add(Me.btnConfirmPublish)
         Me.PanelPublish.Controls.Add(Me.btnPublishBack)
         Me.PanelPublish.Location = New System.Drawing.Point(0, 0)
@@ -935,15 +935,15 @@ Partial Class Form1
         Me.lblPubMsg.TabIndex = 44
         Me.lblPubMsg.Text = "Please review and click Confirm - Publish."
         '
-        'bntPubComplete
+        'btnPubComplete
         '
-        Me.bntPubComplete.ForeColor = System.Drawing.Color.Black
-        Me.bntPubComplete.Location = New System.Drawing.Point(268, 3)
-        Me.bntPubComplete.Name = "bntPubComplete"
-        Me.bntPubComplete.Size = New System.Drawing.Size(115, 33)
-        Me.bntPubComplete.TabIndex = 0
-        Me.bntPubComplete.Text = "Cancel/Close"
-        Me.bntPubComplete.UseVisualStyleBackColor = False
+        Me.btnPubComplete.ForeColor = System.Drawing.Color.Black
+        Me.btnPubComplete.Location = New System.Drawing.Point(268, 3)
+        Me.btnPubComplete.Name = "btnPubComplete"
+        Me.btnPubComplete.Size = New System.Drawing.Size(115, 33)
+        Me.btnPubComplete.TabIndex = 0
+        Me.btnPubComplete.Text = "Cancel/Close"
+        Me.btnPubComplete.UseVisualStyleBackColor = False
         '
         'btnConfirmPublish
         '
@@ -1090,7 +1090,7 @@ Partial Class Form1
     Friend WithEvents lbDP As Label
     Friend WithEvents lblPublishDocs As Label
     Friend WithEvents lblPubMsg As Label
-    Friend WithEvents bntPubComplete As Button
+    Friend WithEvents btnPubComplete As Button
     Friend WithEvents btnConfirmPublish As Button
     Friend WithEvents btnPublishBack As Button
     Friend WithEvents OpenFileDialog1 As OpenFileDialog

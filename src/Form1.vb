@@ -1123,7 +1123,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub bntPubComplete_Click(sender As Object, e As EventArgs) Handles bntPubComplete.Click
+    Private Sub btnPubComplete_Click(sender As Object, e As EventArgs) Handles btnPubComplete.Click
         ClosePublish()
     End Sub
 
@@ -1132,9 +1132,9 @@ Public Class Form1
     End Sub
 
     Private Sub btnConfirmPublish_Click(sender As Object, e As EventArgs) Handles btnConfirmPublish.Click
-        bntPubComplete.Enabled = False
+        btnPubComplete.Enabled = False
         Publish()
-        bntPubComplete.Enabled = True
+        btnPubComplete.Enabled = True
     End Sub
     Public Sub Publish()
         lblPublishResults.Text = ""
@@ -1211,7 +1211,7 @@ Public Class Form1
             ToolStripStatusLabel1.Text = "Publish Complete: " + AttTitle
             lblPublishResults.Text = "Publish Complete: " + AttTitle
             lblPubMsg.Text = "Publish Complete - click Close to Exit"
-            bntPubComplete.Text = "Close"
+            btnPubComplete.Text = "Close"
             Try
                 ' Rows whose FileName is the file just sent are marked "Y". Next stays enabled
                 ' only while some row is still "N".
